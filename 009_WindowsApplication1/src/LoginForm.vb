@@ -1,0 +1,3 @@
+Public Class LoginForm
+
+End Class
