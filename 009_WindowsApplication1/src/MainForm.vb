@@ -44,4 +44,24 @@ Public Class MainForm
         lf.Dispose()
 
     End Sub
+
+    Private Sub RegistrationButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegistrationButton.Click
+
+        Dim rf As New InputDialog.Form1
+
+        rf.ShowDialog()
+
+        rf.Dispose()
+
+    End Sub
+
+    Private Sub InquiryButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InquiryButton.Click
+
+        Dim qf As New Form1
+
+        qf.ShowDialog()
+
+        qf.Dispose()
+
+    End Sub
 End Class
