@@ -56,6 +56,25 @@ Public Module Dialogs
         DirectCast(dialog.AcceptButton, Button).PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Starts the program as Mono does, by its entry point, waits for its main window and closes it
+    ''' (or ends it the given way); the program must then end.
+    ''' </summary>
+    Public Sub AssertStartsOn(Of T As Form)(Optional [end] As Action(Of T) = Nothing)
+        Dim main As T = Nothing
+        Dim known = Application.OpenForms.OfType(Of T)().ToList()
+        Dim program As New Threading.Thread(Sub() GetType(T).Assembly.EntryPoint.Invoke(Nothing, If(GetType(T).Assembly.EntryPoint.GetParameters().Length = 0, Nothing, {New String() {}})))
+        program.Start()
+        Dim until = Date.Now.AddSeconds(20)
+        While main Is Nothing AndAlso Date.Now < until
+            Threading.Thread.Sleep(100)
+            main = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) Not known.Contains(f))
+        End While
+        Assert.NotNull(main)
+        main.Invoke(If([end], Sub(f As T) f.Close()), main)
+        Assert.True(program.Join(10000))
+    End Sub
+
     Public Function Find(Of T As Control)(parent As Control, name As String) As T
         Return DirectCast(parent.Controls.Find(name, True).Single(), T)
     End Function

@@ -54,4 +54,9 @@ Public Class Form1Tests
         Assert.Equal("Read", caption)
     End Sub
 
+    <Fact>
+    Public Sub TheProgramStartsOnForm1()
+        AssertStartsOn(Of CSV.Form1)()
+    End Sub
+
 End Class

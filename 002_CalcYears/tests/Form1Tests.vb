@@ -12,4 +12,9 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheProgramStartsOnForm1()
+        AssertStartsOn(Of CalcYears.Form1)()
+    End Sub
+
 End Class

@@ -75,4 +75,9 @@ Public Class Form1Tests
         Assert.InRange(inked, 1, 2000)
     End Sub
 
+    <Fact>
+    Public Sub TheProgramStartsOnForm1()
+        AssertStartsOn(Of Print.Form1)()
+    End Sub
+
 End Class

@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Text
-Imports System.Threading
 
 Public Class Form1Tests
     Implements IDisposable
@@ -149,14 +148,8 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ExitEndsTheProgram()
-        Dim program As New Thread(Sub()
-                                      Dim main As New WindowsApplication1.Form1
-                                      AddHandler main.Shown, Sub() Find(Of Button)(main, "ExitButton").PerformClick()
-                                      Application.Run(main)
-                                  End Sub)
-        program.Start()
-        Assert.True(program.Join(10000))
+    Public Sub TheProgramStartsOnForm1AndExitEndsIt()
+        AssertStartsOn(Of WindowsApplication1.Form1)(Sub(f) Find(Of Button)(f, "ExitButton").PerformClick())
     End Sub
 
 End Class

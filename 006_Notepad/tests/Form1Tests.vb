@@ -65,4 +65,9 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheProgramStartsOnForm1()
+        AssertStartsOn(Of Notepad.Form1)()
+    End Sub
+
 End Class

@@ -46,4 +46,9 @@ Public Class Form1Tests
         Assert.Equal("会員の登録:入力完了。", ClickOK())
     End Sub
 
+    <Fact>
+    Public Sub TheProgramStartsOnForm1()
+        AssertStartsOn(Of InputDialog.Form1)()
+    End Sub
+
 End Class

@@ -43,4 +43,9 @@ Public Class ClockFormTests
         Assert.Equal(Color.Black, button.ForeColor)
     End Sub
 
+    <Fact>
+    Public Sub TheProgramStartsOnTheClockAndExitEndsIt()
+        AssertStartsOn(Of Clock.ClockForm)(Sub(f) Find(Of Button)(f, "ExitButton").PerformClick())
+    End Sub
+
 End Class

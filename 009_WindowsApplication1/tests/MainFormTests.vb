@@ -68,4 +68,9 @@ Public Class MainFormTests
         Assert.Equal("山田 東京都世田谷区××× 03-XXXX-XXXX 1978-07-10", shown)
     End Sub
 
+    <Fact>
+    Public Sub TheProgramStartsOnTheMenu()
+        AssertStartsOn(Of WindowsApplication1.MainForm)()
+    End Sub
+
 End Class
