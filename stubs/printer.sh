@@ -4,8 +4,9 @@
 # printer-driver-cups-pdf. Starts cupsd if it is not running and adds the PDF queue as the default
 # printer if there is none.
 set -e
-pgrep -x cupsd >/dev/null || cupsd
-for _ in $(seq 50); do lpstat -r >/dev/null 2>&1 && break; sleep 0.2; done
+running() { lpstat -r 2>/dev/null | grep -q "scheduler is running"; }
+running || cupsd
+for _ in $(seq 50); do running && break; sleep 0.2; done
 if ! lpstat -d 2>/dev/null | grep -q "system default destination:"; then
   lpadmin -p PDF -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_noopt.ppd -E
   lpadmin -d PDF
