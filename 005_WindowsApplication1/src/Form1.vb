@@ -58,6 +58,7 @@ Public Class Form1
         'ラベルに現在表示中のレコード番号を表示
         NumberLabel.Text = "登録 " & (NowIndex + 1).ToString & "/" & DBCount.ToString
         ShowDB()    '表示中のレコードの内容をフォームの部品に表示
+        NewData = False             '新規入力モードを解除
     End Sub
     ''' <summary>
     ''' 「>」（次へ）がクリックされたときの処理
@@ -73,6 +74,7 @@ Public Class Form1
         'ラベルに現在表示中のレコード番号を表示
         NumberLabel.Text = "登録 " & (NowIndex + 1).ToString & "/" & DBCount.ToString
         ShowDB()    ' 表示中のレコードの内容をフォームの部品に表示
+        NewData = False             '新規入力モードを解除
     End Sub
     ''' <summary>
     ''' 「新規入力」ボタンがクリックされた時の処理
@@ -173,8 +175,9 @@ Public Class Form1
                 db_reader = New IO.StreamReader(FileName, System.Text.Encoding.Default)
                 Do While Not db_reader.EndOfStream
                     ' A line with fewer than four fields, or a fourth field CDate cannot read,
-                    ' raises an exception that is handled below.
-                    field = db_reader.ReadLine.Split(","c)
+                    ' raises an exception that is handled below. A field in double quotes may
+                    ' hold commas (see CsvField).
+                    field = New FileIO.TextFieldParser(New IO.StringReader(db_reader.ReadLine)) With {.Delimiters = {","}, .TrimWhiteSpace = False}.ReadFields()
                     ReDim Preserve DB(DBCount)
                     With DB(DBCount)
                         .Name = field(0)
@@ -243,9 +246,9 @@ Public Class Form1
                 db_writer = New IO.StreamWriter(FileName, False, System.Text.Encoding.Default)
                 For i As Integer = 0 To DBCount - 1
                     With DB(i)
-                        db_writer.Write(.Name & ",")
-                        db_writer.Write(.Address & ",")
-                        db_writer.Write(.Tel & ",")
+                        db_writer.Write(CsvField(.Name) & ",")
+                        db_writer.Write(CsvField(.Address) & ",")
+                        db_writer.Write(CsvField(.Tel) & ",")
                         db_writer.WriteLine(.Birthday.ToString("yyyy/MM/dd"))
                     End With
                 Next
@@ -302,6 +305,15 @@ Public Class Form1
         TelBox.Text = ""
         BirthdayBox.Value = Date.Today
     End Sub
+    ''' <summary>
+    ''' カンマや「"」を含む項目を「"」で囲み、CSVの１項目にする
+    ''' </summary>
+    Private Function CsvField(ByVal text As String) As String
+        If text.Contains(",") Or text.Contains("""") Then
+            Return """" & text.Replace("""", """""") & """"
+        End If
+        Return text
+    End Function
 #End Region
 
 End Class

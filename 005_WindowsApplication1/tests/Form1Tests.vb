@@ -61,6 +61,10 @@ Public Class Form1Tests
         Click("BackButton")
         Click("NextButton")
         Assert.Equal("登録 2/2 伊藤二", Shown())
+        Click("NewButton")
+        Click("BackButton")
+        Register("安部二", #1/2/1970#)
+        Assert.Equal("登録 1/2 安部二", Shown())
     End Sub
 
     <Fact>
@@ -102,18 +106,20 @@ Public Class Form1Tests
     <Fact>
     Public Sub SaveThenOpenRoundTripsTheRecords()
         RegisterThree()
+        Register("上野,修三", #5/6/1990#)
         Dim file = Path.Combine(Folder, "db.txt")
         Assert.Equal("簡易住所録 - " & file, Choose("SaveButton", file))
         Assert.Equal({"安部,安部の住所,03-0000-0000,1970/01/02",
                       "伊藤,伊藤の住所,03-0000-0000,1980/03/04",
-                      "上野,上野の住所,03-0000-0000,1990/05/06"}, System.IO.File.ReadAllLines(file, Encoding.Default))
+                      """上野,修三"",""上野,修三の住所"",03-0000-0000,1990/05/06"}, System.IO.File.ReadAllLines(file, Encoding.Default))
 
         Click("DeleteButton")
         Choose("OpenButton", file)
         Assert.Equal("登録 1/3 安部", Shown())
         Click("NextButton")
         Click("NextButton")
-        Assert.Equal("登録 3/3 上野", Shown())
+        Assert.Equal("登録 3/3 上野,修三", Shown())
+        Assert.Equal("上野,修三の住所", Find(Of TextBox)(Form, "AddressBox").Text)
         Assert.Equal(#5/6/1990#, Find(Of DateTimePicker)(Form, "BirthdayBox").Value)
     End Sub
 
