@@ -79,16 +79,18 @@ Public Class Form1
                 End If
 
                 'データの追加
-                ReDim Preserve DB(Idx)
                 ' A line with fewer than four fields throws here and stops reading. Records read
-                ' earlier stay, along with the slot just added by ReDim.
+                ' earlier stay; DB grows only once the whole record has been read.
                 str = sr.ReadLine.Split(","c)
-                With DB(Idx)
+                Dim Rec As DBField
+                With Rec
                     .Name = str(0)
                     .Zip = str(1)
                     .Address = str(2)
                     .Tel = str(3)
                 End With
+                ReDim Preserve DB(Idx)
+                DB(Idx) = Rec
             End While
 
         Catch ex As Exception
