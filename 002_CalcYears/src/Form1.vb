@@ -8,7 +8,7 @@ Public Class Form1
         ' Solves pv*(1+r/100)^n = fv; 100 to 200 yen at 10% gives about 7.27.
         Dim n As Decimal = Math.Log(fv / pv, 1 + r / 100)
 
-        YearsBox.Text = Math.Round(n, 2, MidpointRounding.AwayFromZero).ToString("0.0") & " 年"
+        YearsBox.Text = Math.Round(n, 2, MidpointRounding.AwayFromZero).ToString("0.00") & " 年"
 
     End Sub
 

@@ -8,7 +8,7 @@ Public Class Form1Tests
             Find(Of NumericUpDown)(form, "FutureValueBox").Value = 200
             Find(Of NumericUpDown)(form, "RateBox").Value = 10
             Find(Of Button)(form, "CalcButton").PerformClick()
-            Assert.Equal("7.3 年", Find(Of TextBox)(form, "YearsBox").Text)
+            Assert.Equal("7.27 年", Find(Of TextBox)(form, "YearsBox").Text)
         End Using
     End Sub
 
