@@ -18,7 +18,7 @@ Public Class Form1
         future = present * (1 + rate / 100) ^ years
 
         '計算結果を画面に表示
-        FutureValueBox.Text = Math.Round(future, 2, _
+        FutureValueBox.Text = Math.Round(future, 0, _
                                          MidpointRounding.AwayFromZero). _
                                          ToString("#,##0") & " 円"
     End Sub
