@@ -22,41 +22,41 @@ Partial Class Form1
     'コード エディタを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.ReadButton = New System.Windows.Forms.Button()
+        Me.WriteButton = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
-        'Button2
+        'ReadButton
         '
-        Me.Button2.Location = New System.Drawing.Point(84, 12)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 0
-        Me.Button2.Text = "読み込み"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.ReadButton.Location = New System.Drawing.Point(84, 12)
+        Me.ReadButton.Name = "ReadButton"
+        Me.ReadButton.Size = New System.Drawing.Size(75, 23)
+        Me.ReadButton.TabIndex = 0
+        Me.ReadButton.Text = "読み込み"
+        Me.ReadButton.UseVisualStyleBackColor = True
         '
-        'Button1
+        'WriteButton
         '
-        Me.Button1.Location = New System.Drawing.Point(3, 12)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "書き込み"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.WriteButton.Location = New System.Drawing.Point(3, 12)
+        Me.WriteButton.Name = "WriteButton"
+        Me.WriteButton.Size = New System.Drawing.Size(75, 23)
+        Me.WriteButton.TabIndex = 1
+        Me.WriteButton.Text = "書き込み"
+        Me.WriteButton.UseVisualStyleBackColor = True
         '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(284, 90)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.WriteButton)
+        Me.Controls.Add(Me.ReadButton)
         Me.Name = "Form1"
         Me.Text = "Form1"
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents ReadButton As System.Windows.Forms.Button
+    Friend WithEvents WriteButton As System.Windows.Forms.Button
 
 End Class

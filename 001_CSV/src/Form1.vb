@@ -25,7 +25,7 @@ Public Class Form1
         DB(2).Tel = "044-999-9999"
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub WriteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WriteButton.Click
         Dim sw As System.IO.StreamWriter = Nothing
 
         Try
@@ -43,7 +43,7 @@ Public Class Form1
             For l As Integer = 0 To numLoops
                 With DB(l)
                     ' This field order (Name, Zip, Address, Tel) sets the column positions that
-                    ' Button2 reads back.
+                    ' ReadButton reads back.
                     sw.Write(.Name + ",")
                     sw.Write(.Zip + ",")
                     sw.Write(.Address + ",")
@@ -61,7 +61,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub ReadButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadButton.Click
         Dim sr As System.IO.StreamReader = Nothing
         Dim str() As System.String
 

@@ -31,13 +31,13 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub WriteThenReadAppendsTheRecords()
-        Find(Of Button)(Form, "Button1").PerformClick()
+        Find(Of Button)(Form, "WriteButton").PerformClick()
         Assert.Equal({"安部直人,227-0062,神奈川県横浜市青葉区青葉台,045-999-9999",
                       "伊藤瞳,157-0066,東京都世田谷区成城,03-999-9999",
                       "上野修三,214-0038,神奈川県川崎市多摩区生田,044-999-9999"}, Lines())
 
-        Find(Of Button)(Form, "Button2").PerformClick()
-        Find(Of Button)(Form, "Button1").PerformClick()
+        Find(Of Button)(Form, "ReadButton").PerformClick()
+        Find(Of Button)(Form, "WriteButton").PerformClick()
         Assert.Equal(6, Lines().Length)
         Assert.Equal(Lines()(0), Lines()(3))
     End Sub
@@ -46,7 +46,7 @@ Public Class Form1Tests
     Public Sub ReadingAShortLineShowsTheReadMessage()
         File.WriteAllText(DBFile, "a,b,c" & vbCrLf, Encoding.GetEncoding("shift_jis"))
         Dim caption As String = Nothing
-        Answer(Sub() Find(Of Button)(Form, "Button2").PerformClick(),
+        Answer(Sub() Find(Of Button)(Form, "ReadButton").PerformClick(),
                Sub(box)
                    caption = box.Text
                    CloseMessage(box)
