@@ -33,14 +33,14 @@ Public Class Form1
             ' the reader below, or the Japanese text will not round-trip.
             sw = New System.IO.StreamWriter("D:\DB.txt", False, System.Text.Encoding.GetEncoding("shift_jis"))
 
-            Dim numLoops As Integer
+            Dim lastIndex As Integer
             If DB Is Nothing Then
                 ' With -1 as the upper bound, the loop runs zero times and writes an empty file.
-                numLoops = -1
+                lastIndex = -1
             Else
-                numLoops = DB.GetUpperBound(0)
+                lastIndex = DB.GetUpperBound(0)
             End If
-            For l As Integer = 0 To numLoops
+            For l As Integer = 0 To lastIndex
                 With DB(l)
                     ' This field order (Name, Zip, Address, Tel) sets the column positions that
                     ' ReadButton reads back.
