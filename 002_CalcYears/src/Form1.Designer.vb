@@ -2,7 +2,7 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Form0 dZbhvÅÄÛéXgARzST
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
@@ -14,12 +14,12 @@ Partial Class Form1
         End Try
     End Sub
 
-    'Windows tH[ fUC i[Ég’p.
+    'Windows フォーム デザイナーで必要です。
     Private components As System.ComponentModel.IContainer
 
-    'RpCUgÉK v¤ãÀÀª
-    'Windows tH[ fUC ğgpµÄÏXÂ\Å·B
-    'RpCR[hGfB^Ìg¤Åí»éÆÍÂ\Å·B
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。  
+    'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.PresentValueLabel1 = New System.Windows.Forms.Label()

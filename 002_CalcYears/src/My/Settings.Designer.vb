@@ -12,7 +12,7 @@ Namespace My
 
         Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings), MySettings)
 
-#Region "My.Settings Šú’è•Û‘¶‚Ìƒz[ƒ€±°¸Ø"
+#Region "My.Settings 自動保存機能"
 #If _MyType = "WindowsForms" Then
         Private Shared addedHandler As Boolean
 

@@ -5,7 +5,7 @@ Option Explicit On
 Namespace My.Resources
     
     '''<summary>
-    '''  —\Œ¾µ‚½•¶š—ñ‚È‚Çi“™‚ğŒŸõ‚·‚é‚½‚ß‚Ìw—ñ‰»‚³‚ê‚½ƒŠƒ\[ƒX ƒNƒ‰ƒXB
+    '''  A strongly-typed resource class, for looking up localized strings, etc.
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"), _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
@@ -18,7 +18,7 @@ Namespace My.Resources
         Private resourceCulture As Global.System.Globalization.CultureInfo
 
         '''<summary>
-        '''  ‚±‚ÌƒNƒ‰ƒX‚ÅˆÛÏŒyŒ¸XMLƒR[ƒhŞØSŒ§š¤J‚³‚ê‚Ä‚¢‚éŞØS—»ƒ\ƒ[ƒX ƒuƒŠƒvw—ñ‰»‚³‚ê‚½ƒŠƒ\[ƒX ƒNƒ‰ƒX Œ`®B
+        '''  Returns the cached ResourceManager instance used by this class.
         '''</summary>
         <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
         Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
@@ -32,8 +32,8 @@ Namespace My.Resources
         End Property
 
         '''<summary>
-        '''  ‚±‚Ì‹‘®•¶š—ñƒŠƒ\[ƒX‚ğg—p‚·‚é‚·‚×‚Ä‚ÌƒŠƒ\[ƒX ƒ‹ƒbƒNƒAƒbƒv‚ÉŠÖ‚·‚é
-        '''  Œ»İ‚ÌƒXƒŒƒbƒh‚ÌCurrentUICultureƒvƒƒpƒeƒB‚ğã‘‚«‚µ‚Ü‚·B
+        '''  Overrides the current thread's CurrentUICulture property for all
+        '''  resource lookups using this strongly typed resource class.
         '''</summary>
         <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
         Friend Property Culture() As Global.System.Globalization.CultureInfo
