@@ -41,9 +41,9 @@ Public Class Form1
 
         ' In hundredths of an inch, 4 mm is 400/25.4 ≈ 15.748 and 20 mm is 2000/25.4 ≈ 78.740.
         e.Graphics.DrawLine(Pens.Black, _
-                            e.MarginBounds.Left, e.MarginBounds.Top + 15.748031496062992120478752338759F, _
-                            e.MarginBounds.Left + 78.74015748031496061002815547825F, _
-                            e.MarginBounds.Top + 15.748031496062992120478752338759F)
+                            e.MarginBounds.Left, e.MarginBounds.Top + 15.748032F, _
+                            e.MarginBounds.Left + 78.74016F, _
+                            e.MarginBounds.Top + 15.748032F)
         fnt.Dispose()
     End Sub
 
