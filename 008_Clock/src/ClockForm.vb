@@ -40,7 +40,7 @@ Public Class ClockForm
     End Sub
 
     ''' <summary>
-    ''' チェックのButtonのMouseLeaveイベントハンドラ
+    ''' CheckButtonのMouseLeaveイベントハンドラ
     ''' </summary>
     ''' <param name="sender">イベントの発生元</param>
     ''' <param name="e">イベントの引数</param>
