@@ -22,12 +22,12 @@ Partial Class Form1
     'コード エディタを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Label1 = New System.Windows.Forms.Label()
-        Me.Label2 = New System.Windows.Forms.Label()
-        Me.Label3 = New System.Windows.Forms.Label()
-        Me.Label4 = New System.Windows.Forms.Label()
-        Me.Label5 = New System.Windows.Forms.Label()
-        Me.Label6 = New System.Windows.Forms.Label()
+        Me.NameLabel = New System.Windows.Forms.Label()
+        Me.ZipLabel = New System.Windows.Forms.Label()
+        Me.AddressLabel = New System.Windows.Forms.Label()
+        Me.TelLabel = New System.Windows.Forms.Label()
+        Me.MailLabel = New System.Windows.Forms.Label()
+        Me.OfficeLabel = New System.Windows.Forms.Label()
         Me.NameBox = New System.Windows.Forms.TextBox()
         Me.ZipBox = New System.Windows.Forms.TextBox()
         Me.AddressBox = New System.Windows.Forms.TextBox()
@@ -37,59 +37,59 @@ Partial Class Form1
         Me.OKButton = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
-        'Label1
+        'NameLabel
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(12, 15)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(35, 12)
-        Me.Label1.TabIndex = 0
-        Me.Label1.Text = "氏名："
+        Me.NameLabel.AutoSize = True
+        Me.NameLabel.Location = New System.Drawing.Point(12, 15)
+        Me.NameLabel.Name = "NameLabel"
+        Me.NameLabel.Size = New System.Drawing.Size(35, 12)
+        Me.NameLabel.TabIndex = 0
+        Me.NameLabel.Text = "氏名："
         '
-        'Label2
+        'ZipLabel
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(12, 40)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(23, 12)
-        Me.Label2.TabIndex = 2
-        Me.Label2.Text = "〒："
+        Me.ZipLabel.AutoSize = True
+        Me.ZipLabel.Location = New System.Drawing.Point(12, 40)
+        Me.ZipLabel.Name = "ZipLabel"
+        Me.ZipLabel.Size = New System.Drawing.Size(23, 12)
+        Me.ZipLabel.TabIndex = 2
+        Me.ZipLabel.Text = "〒："
         '
-        'Label3
+        'AddressLabel
         '
-        Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(12, 65)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(35, 12)
-        Me.Label3.TabIndex = 4
-        Me.Label3.Text = "住所："
+        Me.AddressLabel.AutoSize = True
+        Me.AddressLabel.Location = New System.Drawing.Point(12, 65)
+        Me.AddressLabel.Name = "AddressLabel"
+        Me.AddressLabel.Size = New System.Drawing.Size(35, 12)
+        Me.AddressLabel.TabIndex = 4
+        Me.AddressLabel.Text = "住所："
         '
-        'Label4
+        'TelLabel
         '
-        Me.Label4.AutoSize = True
-        Me.Label4.Location = New System.Drawing.Point(12, 90)
-        Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(59, 12)
-        Me.Label4.TabIndex = 6
-        Me.Label4.Text = "電話番号："
+        Me.TelLabel.AutoSize = True
+        Me.TelLabel.Location = New System.Drawing.Point(12, 90)
+        Me.TelLabel.Name = "TelLabel"
+        Me.TelLabel.Size = New System.Drawing.Size(59, 12)
+        Me.TelLabel.TabIndex = 6
+        Me.TelLabel.Text = "電話番号："
         '
-        'Label5
+        'MailLabel
         '
-        Me.Label5.AutoSize = True
-        Me.Label5.Location = New System.Drawing.Point(12, 115)
-        Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(39, 12)
-        Me.Label5.TabIndex = 8
-        Me.Label5.Text = "メール："
+        Me.MailLabel.AutoSize = True
+        Me.MailLabel.Location = New System.Drawing.Point(12, 115)
+        Me.MailLabel.Name = "MailLabel"
+        Me.MailLabel.Size = New System.Drawing.Size(39, 12)
+        Me.MailLabel.TabIndex = 8
+        Me.MailLabel.Text = "メール："
         '
-        'Label6
+        'OfficeLabel
         '
-        Me.Label6.AutoSize = True
-        Me.Label6.Location = New System.Drawing.Point(12, 140)
-        Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(59, 12)
-        Me.Label6.TabIndex = 10
-        Me.Label6.Text = "勤務先名："
+        Me.OfficeLabel.AutoSize = True
+        Me.OfficeLabel.Location = New System.Drawing.Point(12, 140)
+        Me.OfficeLabel.Name = "OfficeLabel"
+        Me.OfficeLabel.Size = New System.Drawing.Size(59, 12)
+        Me.OfficeLabel.TabIndex = 10
+        Me.OfficeLabel.Text = "勤務先名："
         '
         'NameBox
         '
@@ -154,12 +154,12 @@ Partial Class Form1
         Me.Controls.Add(Me.AddressBox)
         Me.Controls.Add(Me.ZipBox)
         Me.Controls.Add(Me.NameBox)
-        Me.Controls.Add(Me.Label6)
-        Me.Controls.Add(Me.Label5)
-        Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.OfficeLabel)
+        Me.Controls.Add(Me.MailLabel)
+        Me.Controls.Add(Me.TelLabel)
+        Me.Controls.Add(Me.AddressLabel)
+        Me.Controls.Add(Me.ZipLabel)
+        Me.Controls.Add(Me.NameLabel)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -169,12 +169,12 @@ Partial Class Form1
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents NameLabel As System.Windows.Forms.Label
+    Friend WithEvents ZipLabel As System.Windows.Forms.Label
+    Friend WithEvents AddressLabel As System.Windows.Forms.Label
+    Friend WithEvents TelLabel As System.Windows.Forms.Label
+    Friend WithEvents MailLabel As System.Windows.Forms.Label
+    Friend WithEvents OfficeLabel As System.Windows.Forms.Label
     Friend WithEvents NameBox As System.Windows.Forms.TextBox
     Friend WithEvents ZipBox As System.Windows.Forms.TextBox
     Friend WithEvents AddressBox As System.Windows.Forms.TextBox
