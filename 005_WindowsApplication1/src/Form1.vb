@@ -161,10 +161,10 @@ Public Class Form1
     ''' <param name="e">メソッドの引数</param>
     Private Sub OpenButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenButton.Click
         Dim FileName As String
-        Dim md As DialogResult
+        Dim result As DialogResult
 
-        md = DBOpenDialog.ShowDialog
-        If md = Windows.Forms.DialogResult.OK Then
+        result = DBOpenDialog.ShowDialog
+        If result = Windows.Forms.DialogResult.OK Then
             FileName = DBOpenDialog.FileName
             Dim db_reader As IO.StreamReader = Nothing
             Dim field() As String
@@ -230,14 +230,14 @@ Public Class Form1
     ''' <param name="e">メソッドの引数</param>
     Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         Dim FileName As String
-        Dim md As DialogResult
+        Dim result As DialogResult
         If DBCount = 0 Then
             MessageBox.Show("何も登録されていないので保存できません。", "簡易住所録")
             Exit Sub
         End If
 
-        md = DBSaveDialog.ShowDialog
-        If md = Windows.Forms.DialogResult.OK Then
+        result = DBSaveDialog.ShowDialog
+        If result = Windows.Forms.DialogResult.OK Then
             FileName = DBSaveDialog.FileName
             Dim db_writer As IO.StreamWriter = Nothing
             Try
